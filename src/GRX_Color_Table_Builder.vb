@@ -803,10 +803,11 @@ Public Class GRX_Color_Table_Builder
 
 
     ''' <summary>
-    ''' Rebuilds the text from the current grid and settings; Scale and Offset are written exactly
-    ''' as the fields hold them now.
+    ''' Rebuilds the text from the current grid and settings; returnUnit first sets Scale and
+    ''' Offset from the chosen Product and Unit.
     ''' </summary>
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        returnUnit()
         Me.PalFile.Text = returnPalFile()
     End Sub
 

@@ -30,7 +30,8 @@ Public Class PaletteLine
             DataLine = DataLine.Replace("|", ";") 'Replaces various different value separators with a single value separator so the multiple RGBA values in the data string can be split
         End While
 
-        Dim lineData As String() = DataLine.Split(";") 'Splits the data string into 4 segments - "DataValue", "RGBA", "RGBA2" and the color curve value if provided
+        Dim lineData As String() = DataLine.Split(";") 'Splits the data string into "RGBA", "RGBA2", "DataValue" and, for gradient rows, an empty last segment - or, for solid rows, into "RGBA" and "DataValue"
+        If lineData.Count = 2 Then lineData = {lineData(0), lineData(0), lineData(1)} 'A solid row's RGBA2 is its RGBA
 
         RGBA = lineData(0).Replace(",", " ") 'Replaces values with commas with values separated with a space
         RGBA2 = lineData(1).Replace(",", " ") 'Replace RGBA2 values with commas with values separated with spaces

@@ -1,0 +1,48 @@
+<TestFixture>
+Public Class ConverterTests
+    Inherits FormTests
+
+    Private Const WSV3Table As String = "Storm" & vbCrLf & "255,0,0,255|10" & vbCrLf & "0,0,255,255;255,255,255,128|20|"
+
+    <Test>
+    Public Sub PalImportConvertsColorLinesToWspal()
+        Dim converter As Converter = Forms.Converter
+        converter.Show()
+        Dim path As String = TempFile("radar.pal", "Color: 5 9 9 9" & vbNewLine & "Product: BR" & vbNewLine & "Step: 10" & vbNewLine & "Color: 10 255 0 0" & vbNewLine &
+                                      "SolidColor: 20 0 255 0" & vbNewLine & "Color4: 30 0 0 255 128 255 255 255 0" & vbNewLine)
+        Answer(AddressOf converter.palFileBrowse.PerformClick, path)
+        Assert.That(converter.palFilePath.Text, [Is].EqualTo(path))
+        converter.wspalTableName.Text = "Radar"
+
+        converter.palImport.PerformClick()
+
+        Assert.That(converter.convertedWSPAL.Text, [Is].EqualTo("Radar" & vbNewLine & "255,0,0,255;255,0,0,255|10|" & vbNewLine & "0,255,0,255|20" & vbNewLine & "0,0,255,128;255,255,255,0|30|"))
+    End Sub
+
+    Private Shared Function ImportWSPAL(product As String, unit As String, decimals As Integer) As String
+        Dim converter As Converter = Forms.Converter
+        converter.Show()
+        converter.TabControl1.SelectedTab = converter.TabPage2
+        Answer(AddressOf converter.wspalFileBrowse.PerformClick, TempFile("storm.wspal", WSV3Table))
+        converter.specifiedProduct.SelectedItem = product
+        converter.specifiedUnit.SelectedItem = unit
+        converter.specifiedStep.Value = 10
+        converter.specifiedDecimals.Value = decimals
+        converter.wspalImport.PerformClick()
+        Return converter.convertedPAL.Text
+    End Function
+
+    <Test>
+    Public Sub WspalImportPreviewsPalWithChosenHeader()
+        Dim text As String = ImportWSPAL("2mt", "°C", 0)
+
+        StringAssert.Contains(String.Join(Environment.NewLine, {"Product: 2mt", "Units: °C", "Step: 10", "Scale: 1", "", "SolidColor: 10 255 0 0", "Color4: 20 0 0 255 255 255 255 255 128", ""}), text)
+    End Sub
+
+    <Test>
+    Public Sub WspalImportAppliesOnlyNonZeroHeaderOptions()
+        StringAssert.Contains(String.Join(Environment.NewLine, {"Step: 10", "Offset: 273", "Scale: 1", "Decimals: 2", ""}), ImportWSPAL("2mt", "K", 2))
+        StringAssert.Contains(String.Join(Environment.NewLine, {"Step: 10", "", ""}), ImportWSPAL("BR", "dBZ", 0))
+    End Sub
+
+End Class
