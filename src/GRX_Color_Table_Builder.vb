@@ -518,9 +518,9 @@ Public Class GRX_Color_Table_Builder
                 End If
 
                 ' Both grids receive the same cells in the same order; columns beyond the array's
-                ' length stay empty.
-                Me.ImportedTableView.Rows.Add(newLine)
-                Me.ColorSchemeTable.Rows.Add(newLine)
+                ' length stay empty, and values beyond ImportedTableView's columns are dropped.
+                Me.ImportedTableView.Rows.Add(newLine.Take(ImportedTableView.Columns.Count).ToArray())
+                Me.ColorSchemeTable.Rows.Add(newLine.Take(ImportedTableView.Columns.Count).ToArray())
             End If
         Next
 

@@ -57,6 +57,20 @@ Public Class GRXBuilderTests
         StringAssert.DoesNotContain("Decimals", text)
     End Sub
 
+    <Test>
+    Public Sub ImportKeepsFirstNineValuesOfTwoSetColorLine()
+        Dim builder As GRX_Color_Table_Builder = Forms.GRX_Color_Table_Builder
+        builder.Show()
+        builder.TabControl1.SelectedTab = builder.ImportTable
+        builder.FilePath.Text = TempFile("two-sets.pal", "Color4: 15 255 255 0 255 200 0 100 100" & vbNewLine)
+        Assert.That(Answer(AddressOf builder.Import.PerformClick), [Is].EqualTo({"Color Table successfully imported"}))
+
+        Dim expected As String() = {"color4:", "15", "255", "255", "0", "255", "200", "0", "100"}
+        For Each grid As DataGridView In {builder.ImportedTableView, builder.ColorSchemeTable}
+            Assert.That(grid.Rows(0).Cells.Cast(Of DataGridViewCell).Select(Function(cell) cell.Value), [Is].EqualTo(expected))
+        Next
+    End Sub
+
 End Class
 
 <TestFixture>
