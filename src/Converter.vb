@@ -38,6 +38,10 @@ Public Class Converter
     ''' lines, then a wspalFile built from it, then its text in the preview box.
     ''' </summary>
     Private Sub Import_Click(sender As Object, e As EventArgs) Handles palImport.Click
+        If Not File.Exists(palFilePath.Text) Then
+            MsgBox("Invalid File Path")
+            Exit Sub
+        End If
         'Read the file
         Dim parsedPALFile() As String = parseFile(palFilePath.Text)
         ' readPAL skips the first line and any line that is not a colour entry, so comments and
@@ -69,6 +73,10 @@ Public Class Converter
     ''' then applies the Optional values.
     ''' </summary>
     Private Sub wspalImport_Click(sender As Object, e As EventArgs) Handles wspalImport.Click
+        If Not File.Exists(wspathPath.Text) Then
+            MsgBox("Invalid File Path")
+            Exit Sub
+        End If
         Dim parsedWSPALFile() As String = parseFile(wspathPath.Text)
         Dim sourceWSPAL As wspalFile = readWSPAL(parsedWSPALFile)
 
@@ -92,7 +100,7 @@ Public Class Converter
     ''' </summary>
     Private Sub palSave_Click(sender As Object, e As EventArgs) Handles palSave.Click
         Dim saveFile As New SaveFileDialog
-        saveFile.DefaultExt = "C:\Program Files (x86)\GRLevelX\"
+        saveFile.InitialDirectory = "C:\Program Files (x86)\GRLevelX\"
         saveFile.DefaultExt = "*.pal"
         saveFile.Filter = "Color Palette Files|*.pal"
         If saveFile.ShowDialog() = vbOK Then
@@ -116,7 +124,7 @@ Public Class Converter
     ''' </summary>
     Private Sub wspalSave_Click(sender As Object, e As EventArgs) Handles wspalSave.Click
         Dim saveFile As New SaveFileDialog
-        saveFile.DefaultExt = "C:\Program Files (x86)\TempoQuest\WSV3\palettes\"
+        saveFile.InitialDirectory = "C:\Program Files (x86)\TempoQuest\WSV3\palettes\"
         saveFile.DefaultExt = "*.wspal"
         saveFile.Filter = "WSV3 Color Palette Files|*.wspal"
         If saveFile.ShowDialog() = vbOK Then
@@ -322,7 +330,7 @@ Public Class Converter
         ElseIf specifiedProduct.SelectedItem = "CC" Then
             specifiedScale.Value = 100
             specifiedOffset.Value = 0
-        ElseIf specifiedProduct.SelectedItem = "DOD" Or specifiedProduct.SelectedItem = "DSD" Or specifiedProduct.SelectedItem = "OHP" Or specifiedProduct.SelectedItem = "STP" Or specifiedProduct.SelectedItem = "MEHS" Or specifiedProduct.SelectedItem = "snow3" Or specifiedProduct.SelectedItem = "snow6" Or specifiedProduct.SelectedItem = "snowd" Then
+        ElseIf specifiedProduct.SelectedItem = "DOD" Or specifiedProduct.SelectedItem = "DSD" Or specifiedProduct.SelectedItem = "OHP" Or specifiedProduct.SelectedItem = "STP" Or specifiedProduct.SelectedItem = "MEHS" Or specifiedProduct.SelectedItem = "mehs" Or specifiedProduct.SelectedItem = "snow3" Or specifiedProduct.SelectedItem = "snow6" Or specifiedProduct.SelectedItem = "snowd" Then
             If specifiedUnit.SelectedItem = "MM" Then
                 specifiedScale.Value = 1
                 specifiedOffset.Value = 0
@@ -355,10 +363,10 @@ Public Class Converter
                 specifiedScale.Value = 1
                 specifiedOffset.Value = 0
             ElseIf specifiedUnit.SelectedItem = "°/MI" Then
-                specifiedScale.Value = 0.621371
+                specifiedScale.Value = 1.60934
                 specifiedOffset.Value = 0
             ElseIf specifiedUnit.SelectedItem = "°/NM" Then
-                specifiedScale.Value = 0.02953
+                specifiedScale.Value = 1.852
                 specifiedOffset.Value = 0
             End If
         ElseIf specifiedProduct.SelectedItem = "mslp" Then
@@ -366,7 +374,7 @@ Public Class Converter
                 specifiedScale.Value = 1
                 specifiedOffset.Value = 0
             ElseIf specifiedUnit.SelectedItem = "in/Hg" Then
-                specifiedScale.Value = 3.28084
+                specifiedScale.Value = 0.02953
                 specifiedOffset.Value = 0
             End If
         ElseIf specifiedProduct.SelectedItem = "300h" Or specifiedProduct.SelectedItem = "500h" Or specifiedProduct.SelectedItem = "700h" Or specifiedProduct.SelectedItem = "850h" Or specifiedProduct.SelectedItem = "mllcl" Or specifiedProduct.SelectedItem = "mllfc" Then

@@ -200,14 +200,15 @@ Public Class GRX_Color_Table_Builder
     Private Sub RGBA_timer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RGBA_timer.Tick
 
         Try
-            Dim bmp As Bitmap = MakeScreenShot()
-            Dim CursorLocation As Point = Cursor.Position
+            Using bmp As Bitmap = MakeScreenShot()
+                Dim CursorLocation As Point = Cursor.Position
 
-            Dim pxColor As Color = bmp.GetPixel(CursorLocation.X, CursorLocation.Y)
+                Dim pxColor As Color = bmp.GetPixel(CursorLocation.X, CursorLocation.Y)
 
-            R.Value = pxColor.R
-            G.Value = pxColor.G
-            B.Value = pxColor.B
+                R.Value = pxColor.R
+                G.Value = pxColor.G
+                B.Value = pxColor.B
+            End Using
         Catch ex As Exception
             R.Value = 0
             G.Value = 0
@@ -220,14 +221,15 @@ Public Class GRX_Color_Table_Builder
     ''' </summary>
     Private Sub RGBA2_timer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RGBA2_timer.Tick
         Try
-            Dim bmp As Bitmap = MakeScreenShot()
-            Dim CursorLocation As Point = Cursor.Position
+            Using bmp As Bitmap = MakeScreenShot()
+                Dim CursorLocation As Point = Cursor.Position
 
-            Dim pxColor As Color = bmp.GetPixel(CursorLocation.X, CursorLocation.Y)
+                Dim pxColor As Color = bmp.GetPixel(CursorLocation.X, CursorLocation.Y)
 
-            R2.Value = pxColor.R
-            G2.Value = pxColor.G
-            B2.Value = pxColor.B
+                R2.Value = pxColor.R
+                G2.Value = pxColor.G
+                B2.Value = pxColor.B
+            End Using
         Catch ex As Exception
             R2.Value = 0
             G2.Value = 0
@@ -270,7 +272,7 @@ Public Class GRX_Color_Table_Builder
                 Offset = 0
 
             ElseIf Product.SelectedItem = "DOD" Or Product.SelectedItem = "DSD" Or Product.SelectedItem = "OHP" Or
-                Product.SelectedItem = "STP" Or Product.SelectedItem = "MEHS" Or
+                Product.SelectedItem = "STP" Or Product.SelectedItem = "MEHS" Or Product.SelectedItem = "mehs" Or
             Product.SelectedItem = "snow3" Or Product.SelectedItem = "snow6" Or Product.SelectedItem = "snowd" Then
 
                 If Unit.SelectedItem = "MM" Then
@@ -307,10 +309,10 @@ Public Class GRX_Color_Table_Builder
                     Scale = 1
                     Offset = 0
                 ElseIf Unit.SelectedItem = "°/MI" Then
-                    Scale = 0.621371
+                    Scale = 1.60934
                     Offset = 0
                 ElseIf Unit.SelectedItem = "°/NM" Then
-                    Scale = 0.02953
+                    Scale = 1.852
                     Offset = 0
                 End If
 
@@ -319,7 +321,7 @@ Public Class GRX_Color_Table_Builder
                     Scale = 1
                     Offset = 0
                 ElseIf Unit.SelectedItem = "in/Hg" Then
-                    Scale = 3.28084
+                    Scale = 0.02953
                     Offset = 0
                 End If
 
@@ -817,7 +819,7 @@ Public Class GRX_Color_Table_Builder
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim savePalette As New SaveFileDialog()
-        savePalette.DefaultExt = "C:\Program Files (x86)\GRLevelX\"
+        savePalette.InitialDirectory = "C:\Program Files (x86)\GRLevelX\"
         savePalette.DefaultExt = "*.pal"
         savePalette.Filter = "Color Palette Files|*.pal"
 

@@ -38,11 +38,11 @@ Public Class PalFile
             .AppendLine("")
 
             For x As Integer = 0 To paletteLines.Count - 1 'Add palette data
-                If paletteLines(x).isGradient = True Then 'If it's a "color" line then a gradient is used
+                If paletteLines(x).isGradient = True Then 'If it's a "color" line then a gradient is used; a "Color" line, like a solidColor line, is written without A
                     If paletteLines(x).getRGBA = paletteLines(x).getRGBA2 Then 'If RGBA and RGBA2 are the same, then only RGBA is used
-                        .AppendLine(paletteLines(x).getColorType & ": " & paletteLines(x).getDataValue & " " & paletteLines(x).getRGBA)
+                        .AppendLine(paletteLines(x).getColorType & ": " & paletteLines(x).getDataValue & " " & If(paletteLines(x).getColorValue = 0, paletteLines(x).getRGB, paletteLines(x).getRGBA))
                     Else 'RGBA and RGBA2 are different, so both are used
-                        .AppendLine(paletteLines(x).getColorType & ": " & paletteLines(x).getDataValue & " " & paletteLines(x).getRGBA & " " & paletteLines(x).getRGBA2)
+                        .AppendLine(paletteLines(x).getColorType & ": " & paletteLines(x).getDataValue & " " & If(paletteLines(x).getColorValue = 0, paletteLines(x).getRGB & " " & paletteLines(x).getRGB2, paletteLines(x).getRGBA & " " & paletteLines(x).getRGBA2))
                     End If
                 Else 'It's a solidColor line
                     .AppendLine(paletteLines(x).getColorType & ": " & paletteLines(x).getDataValue & " " & paletteLines(x).getRGB)

@@ -84,7 +84,7 @@ Public Class PaletteLine
         'with the color type implied in the variable ct input from the Sub New rutine, all elements for the combinations of data structured inside of "lineData"
         'are analyzed and split up in this routine
 
-        DataValue = Double.Parse(lineData(0)) 'First value in lineData is DataValue
+        DataValue = Double.Parse(lineData(0), Globalization.CultureInfo.InvariantCulture) 'First value in lineData is DataValue, written with a decimal point
 
         If ColorType = 0 Then 'If the color type is "color" (0)
 
@@ -92,7 +92,11 @@ Public Class PaletteLine
 
             RGBA = lineData(1) & " " & lineData(2) & " " & lineData(3) & " 255" 'The next three values are R G B, with full opacity added
 
-            If lineData.Length > 6 Then 'If there are more values, then both RGBA and RGBA2 are represented separately
+            If lineData.Length > 7 Then 'If there are more values, then both RGBA and RGBA2 are represented separately, the first with its A
+
+                RGBA2 = lineData(5) & " " & lineData(6) & " " & lineData(7) & " 255" 'RGB of RGBA2, after the first A
+
+            ElseIf lineData.Length > 6 Then 'Both sets without A
 
                 RGBA2 = lineData(4) & " " & lineData(5) & " " & lineData(6) & " 255" 'RGB or RGBA2
 

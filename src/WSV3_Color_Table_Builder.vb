@@ -128,17 +128,18 @@ Public Class WSV3_Color_Table_Builder
 
     Private Sub RGBA_timer_Tick(sender As Object, e As EventArgs) Handles RGBA_timer.Tick
         Try
-            Dim screenCapture As Bitmap = MakeScreenShot()
+            Using screenCapture As Bitmap = MakeScreenShot()
 
-            Dim cursorPos As Point = Cursor.Position
+                Dim cursorPos As Point = Cursor.Position
 
-            ' A cursor outside the captured screen, or a Nothing bitmap, makes this throw, which
-            ' lands in the catch below.
-            Dim pixel As Color = screenCapture.GetPixel(cursorPos.X, cursorPos.Y)
+                ' A cursor outside the captured screen, or a Nothing bitmap, makes this throw, which
+                ' lands in the catch below.
+                Dim pixel As Color = screenCapture.GetPixel(cursorPos.X, cursorPos.Y)
 
-            R.Value = pixel.R
-            G.Value = pixel.G
-            B.Value = pixel.B
+                R.Value = pixel.R
+                G.Value = pixel.G
+                B.Value = pixel.B
+            End Using
         Catch ex As Exception
             ' Any capture or read failure resets the channels to 0, so the group shows black;
             ' alpha is left unchanged.
@@ -150,15 +151,16 @@ Public Class WSV3_Color_Table_Builder
 
     Private Sub RGBA2_timer_Tick(sender As Object, e As EventArgs) Handles RGBA2_timer.Tick
         Try
-            Dim screenCapture As Bitmap = MakeScreenShot()
+            Using screenCapture As Bitmap = MakeScreenShot()
 
-            Dim cursorPos As Point = Cursor.Position
+                Dim cursorPos As Point = Cursor.Position
 
-            Dim pixel As Color = screenCapture.GetPixel(cursorPos.X, cursorPos.Y)
+                Dim pixel As Color = screenCapture.GetPixel(cursorPos.X, cursorPos.Y)
 
-            R2.Value = pixel.R
-            G2.Value = pixel.G
-            B2.Value = pixel.B
+                R2.Value = pixel.R
+                G2.Value = pixel.G
+                B2.Value = pixel.B
+            End Using
         Catch ex As Exception
             R2.Value = 0
             G2.Value = 0

@@ -37,6 +37,20 @@ Public Class GRXBuilderTests
     End Sub
 
     <Test>
+    Public Sub GenerateTableScalesToChosenUnit()
+        Dim builder As GRX_Color_Table_Builder = Forms.GRX_Color_Table_Builder
+        builder.Show()
+        builder.TabControl1.SelectedTab = builder.GenerateTable
+        For Each choice As String() In New String()() {New String() {"KDP", "°/MI", "1.60934"}, New String() {"KDP", "°/NM", "1.852"}, New String() {"mslp", "in/Hg", "0.02953"}, New String() {"mehs", "IN", "0.0393701"}}
+            If choice(0) = "KDP" Then builder.GRL3.Checked = True Else builder.GRE.Checked = True
+            builder.Product.SelectedItem = choice(0)
+            builder.Unit.SelectedItem = choice(1)
+            builder.Button1.PerformClick()
+            StringAssert.Contains("Scale:       " & choice(2), builder.PalFile.Text)
+        Next
+    End Sub
+
+    <Test>
     Public Sub ImportedTableIsRegeneratedWithItsOwnHeader()
         Dim builder As GRX_Color_Table_Builder = Forms.GRX_Color_Table_Builder
         builder.Show()
