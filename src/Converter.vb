@@ -10,7 +10,7 @@ Imports System.IO
 Imports System.Text
 
 Public Class Converter
-    Private Sub palConverter_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Converter_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
 
@@ -18,7 +18,7 @@ Public Class Converter
     ''' The Import button on this tab starts disabled and is enabled only here, so a .pal import can
     ''' run only after a file has been picked through this dialog, even if a path is typed by hand.
     ''' </summary>
-    Private Sub FileBrowse_Click(sender As Object, e As EventArgs) Handles palFileBrowse.Click
+    Private Sub palFileBrowse_Click(sender As Object, e As EventArgs) Handles palFileBrowse.Click
         ' OpenFileDialog1 is shared with the .wspal tab, so the extension and filter are reset on
         ' every browse rather than set once.
         OpenFileDialog1.DefaultExt = "*.pal"
@@ -37,7 +37,7 @@ Public Class Converter
     ''' Runs the whole .pal to .wspal path: file lines, then a PalFile holding only the colour
     ''' lines, then a wspalFile built from it, then its text in the preview box.
     ''' </summary>
-    Private Sub Import_Click(sender As Object, e As EventArgs) Handles palImport.Click
+    Private Sub palImport_Click(sender As Object, e As EventArgs) Handles palImport.Click
         If Not File.Exists(palFilePath.Text) Then
             MsgBox("Invalid File Path")
             Exit Sub

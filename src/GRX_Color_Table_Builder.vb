@@ -52,7 +52,7 @@ Public Class GRX_Color_Table_Builder
     ''' Handles the Add button. Any exception stops the work at the failing step and shows one
     ''' message box. One example is SelectedItem being Nothing because no color type was picked.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Add.Click
+    Private Sub Add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Add.Click
         Try
             Dim RGBval1 As String
             Dim RGBval2 As String
@@ -94,7 +94,7 @@ Public Class GRX_Color_Table_Builder
 
     Public Event SortCompare As DataGridViewSortCompareEventHandler
 
-    Private Sub DataGridView1_SortCompare(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewSortCompareEventArgs) Handles ColorSchemeTable.SortCompare
+    Private Sub ColorSchemeTable_SortCompare(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewSortCompareEventArgs) Handles ColorSchemeTable.SortCompare
         ' Try a case-sensitive string comparison with the values contained in the cells.
         e.SortResult = String.Compare(e.CellValue1.ToString(), e.CellValue2.ToString())
 
@@ -808,7 +808,7 @@ Public Class GRX_Color_Table_Builder
     ''' Rebuilds the text from the current grid and settings; returnUnit first sets Scale and
     ''' Offset from the chosen Product and Unit.
     ''' </summary>
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         returnUnit()
         Me.PalFile.Text = returnPalFile()
     End Sub

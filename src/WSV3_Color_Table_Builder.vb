@@ -25,7 +25,7 @@ Public Class WSV3_Color_Table_Builder
     ''' Smoothing on and a second color 0,0,255,255 it becomes "255,0,0,255;0,0,255,255|" plus the
     ''' value and a closing "|".
     ''' </summary>
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Add.Click
+    Private Sub Add_Click(sender As Object, e As EventArgs) Handles Add.Click
         Dim RGBA_String As String = R.Value & "," & G.Value & "," & B.Value & "," & A.Value
         Dim RGBA2_String As String = R2.Value & "," & G2.Value & "," & B2.Value & "," & A2.Value
         Try
@@ -183,7 +183,7 @@ Public Class WSV3_Color_Table_Builder
         End If
     End Sub
 
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim set_color As New ColorDialog
 
         ' Seeding the dialog with the current preview lets Cancel leave the color as it was;
