@@ -64,7 +64,7 @@ Public Class Converter
         OpenFileDialog1.DefaultExt = "*.wspal"
         OpenFileDialog1.Filter = "WSV3 Color Palette Files|*.wspal"
         If OpenFileDialog1.ShowDialog() = vbOK Then
-            wspathPath.Text = OpenFileDialog1.FileName
+            wspalFilePath.Text = OpenFileDialog1.FileName
         End If
     End Sub
 
@@ -73,11 +73,11 @@ Public Class Converter
     ''' then applies the Optional values.
     ''' </summary>
     Private Sub wspalImport_Click(sender As Object, e As EventArgs) Handles wspalImport.Click
-        If Not File.Exists(wspathPath.Text) Then
+        If Not File.Exists(wspalFilePath.Text) Then
             MsgBox("Invalid File Path")
             Exit Sub
         End If
-        Dim parsedWSPALFile() As String = parseFile(wspathPath.Text)
+        Dim parsedWSPALFile() As String = parseFile(wspalFilePath.Text)
         Dim sourceWSPAL As wspalFile = readWSPAL(parsedWSPALFile)
 
         ' Product and unit are passed as their displayed text, so a value typed into either combo
