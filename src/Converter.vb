@@ -151,9 +151,7 @@ Public Class Converter
     ''' both import handlers share it.
     ''' </summary>
     Private Function parseFile(filePath As String) As String()
-        Dim parsedFile As String()
-        parsedFile = System.IO.File.ReadAllLines(filePath)
-        Return parsedFile
+        Return File.ReadAllLines(filePath)
     End Function
 
 
@@ -188,13 +186,13 @@ Public Class Converter
                 ' Matching ignores case and looks anywhere in the line. "solidcolor:" also
                 ' contains "color:", so it has to be excluded here or solid colours would be
                 ' tagged 0. "color4:" does not contain "color:", so it reaches its own branch.
-                If palData(i).ToString.ToLower.Contains("color:") And Not palData(i).ToString.ToLower.Contains("solidcolor:") Then
+                If palData(i).ToLower.Contains("color:") And Not palData(i).ToLower.Contains("solidcolor:") Then
                     Dim thisLine As New PaletteLine(palData(i), 0)
                     palTable.addLine(thisLine)
-                ElseIf palData(i).ToString.ToLower.Contains("solidcolor:") Then
+                ElseIf palData(i).ToLower.Contains("solidcolor:") Then
                     Dim thisLine As New PaletteLine(palData(i), 1)
                     palTable.addLine(thisLine)
-                ElseIf palData(i).ToString.ToLower.Contains("color4:") Then
+                ElseIf palData(i).ToLower.Contains("color4:") Then
                     Dim thisLine As New PaletteLine(palData(i), 2)
                     palTable.addLine(thisLine)
                 End If

@@ -30,7 +30,7 @@ Public Class GRX_Color_Table_Builder
     ''' ranges set on the controls keep it from throwing.
     ''' </summary>
     Private Sub RGBA_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles R.ValueChanged, G.ValueChanged, B.ValueChanged
-        RGBA_preview.BackColor = Color.FromArgb(Convert.ToInt32(R.Value), Convert.ToInt32(G.Value), Convert.ToInt32(B.Value))
+        RGBA_preview.BackColor = Color.FromArgb(R.Value, G.Value, B.Value)
     End Sub
 
     ''' <summary>
@@ -38,7 +38,7 @@ Public Class GRX_Color_Table_Builder
     ''' swatch starts black.
     ''' </summary>
     Private Sub RGBA2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles R2.ValueChanged, G2.ValueChanged, B2.ValueChanged
-        RGBA2_preview.BackColor = Color.FromArgb(Convert.ToInt32(R2.Value), Convert.ToInt32(G2.Value), Convert.ToInt32(B2.Value))
+        RGBA2_preview.BackColor = Color.FromArgb(R2.Value, G2.Value, B2.Value)
     End Sub
 
     ''' <summary>
@@ -83,7 +83,7 @@ Public Class GRX_Color_Table_Builder
             ' Column 8 is the read-only preview: its background is painted with the first triple
             ' and it holds no text. With an empty grid the index is -1, which throws and lands in
             ' the Catch.
-            ColorSchemeTable.Rows.Item(ColorSchemeTable.RowCount - 2).Cells.Item(8).Style.BackColor = Color.FromArgb(Convert.ToInt32(R.Value), Convert.ToInt32(G.Value), Convert.ToInt32(B.Value))
+            ColorSchemeTable.Rows.Item(ColorSchemeTable.RowCount - 2).Cells.Item(8).Style.BackColor = Color.FromArgb(R.Value, G.Value, B.Value)
             ColorSchemeTable.AutoResizeColumns()
 
         Catch ex As Exception
@@ -130,7 +130,7 @@ Public Class GRX_Color_Table_Builder
     Private Sub Color_Table_Builder_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         TopMost = False
         Value.Increment = Step_.Value
-        Value.DecimalPlaces = Convert.ToInt32(DecimalVal.Value)
+        Value.DecimalPlaces = DecimalVal.Value
         RGBA2.Enabled = False
     End Sub
 
