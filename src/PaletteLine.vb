@@ -77,7 +77,7 @@ Public Class PaletteLine
         '2. Color: DataValue R G B 255   OR   2. Color: DataValue R G B
         '3. Color: DataValue R G B A R G B A   OR   Color: DataValue R G B A R G B
 
-        Dim lineData As String() = DataLine.Split(" ") 'Splits all the 4 or 8 values (including A) into an array of 9 variables
+        Dim lineData As String() = DataLine.TrimEnd.Split(" ") 'Drops the trailing blank, then splits all the 4 or 8 values (including A) into an array of 9 variables
         'example for "  Color: 5.0  0  0  0 255  255 255 255 255  " (containing arbitrary values for R and G and Direct Knowledge for A - whitespace count should not matter):
         'lineData = {"5.0","0","0","0","255","255","255","255"}
 

@@ -9,14 +9,14 @@ Public Class ConverterTests
         Dim converter As Converter = Forms.Converter
         converter.Show()
         Dim path As String = TempFile("radar.pal", "Color: 5 9 9 9" & vbNewLine & "Product: BR" & vbNewLine & "Step: 10" & vbNewLine & "Color: 10 255 0 0" & vbNewLine &
-                                      "SolidColor: 20 0 255 0" & vbNewLine & "Color4: 30 0 0 255 128 255 255 255 0" & vbNewLine & "Color: 40 255 0 0 255 0 0 255 255" & vbNewLine)
+                                      "SolidColor: 20 0 255 0" & vbNewLine & "Color4: 30 0 0 255 128 255 255 255 0" & vbNewLine & "Color: 40 255 0 0 255 0 0 255 255" & vbNewLine & "Color: 50 0 128 255 255 255 0 " & vbNewLine)
         Answer(AddressOf converter.palFileBrowse.PerformClick, path)
         Assert.That(converter.palFilePath.Text, [Is].EqualTo(path))
         converter.wspalTableName.Text = "Radar"
 
         converter.palImport.PerformClick()
 
-        Assert.That(converter.convertedWSPAL.Text, [Is].EqualTo("Radar" & vbNewLine & "255,0,0,255;255,0,0,255|10|" & vbNewLine & "0,255,0,255|20" & vbNewLine & "0,0,255,128;255,255,255,0|30|" & vbNewLine & "255,0,0,255;0,0,255,255|40|"))
+        Assert.That(converter.convertedWSPAL.Text, [Is].EqualTo("Radar" & vbNewLine & "255,0,0,255;255,0,0,255|10|" & vbNewLine & "0,255,0,255|20" & vbNewLine & "0,0,255,128;255,255,255,0|30|" & vbNewLine & "255,0,0,255;0,0,255,255|40|" & vbNewLine & "0,128,255,255;255,255,0,255|50|"))
     End Sub
 
     <Test>
